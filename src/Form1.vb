@@ -98,15 +98,15 @@ Public Class Form1
         End If
 
         ' Base pressures in Pa carry on from the layer below. At 11000 m the gradient formula
-        ' gives about 22630 Pa, against 22620 here.
+        ' gives about 22632 Pa.
         If H >= -2000 And H < 0 Then
             pa = 127774
         ElseIf H >= 0 And H <= 11000 Then
             pa = 101325
         ElseIf H > 11000 And H <= 20000 Then
-            pa = 22620
+            pa = 22632
         ElseIf H > 20000 And H <= 32000 Then
-            pa = 5469
+            pa = 5475
         ElseIf H > 32000 And H <= 47000 Then
             pa = 868
         ElseIf H > 47000 And H <= 51000 Then
