@@ -128,7 +128,7 @@ Public Class Form1
 
         ' The offset is added after the layer temperature. Pressure below uses Ta and gamma only,
         ' so deltaT changes T, a, rho and the viscosities but not p.
-        T = T + deltaT
+        T = T + ToNumber(deltaT)
 
         ' With the ratio of specific heats 1.4 and T = 288.15 K, a ≈ 340.3 m/s.
         a = Math.Sqrt(1.4 * R * T)
@@ -258,10 +258,9 @@ Public Class Form1
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
-        ' An empty box or a lone minus sign becomes 0 so the late-bound maths gets a number.
-        ' Resetting Text raises this event again.
+        ' An empty box becomes 0. Resetting Text raises this event again. A lone minus sign stays
+        ' so that the digits typed after it make a negative altitude; Units takes it as 0.
         If TextBox1.Text = Nothing Then TextBox1.Text = 0
-        If TextBox1.Text = "-" Then TextBox1.Text = 0
         Call Run()
     End Sub
 
@@ -284,19 +283,27 @@ Public Class Form1
         Call Run()
     End Sub
 
+    ''' <summary>
+    ''' Text that is not a number, such as a lone "-" or "." while typing, counts as 0.
+    ''' </summary>
+    Private Function ToNumber(text As Object) As Double
+        If IsNumeric(text) Then Return text
+        Return 0
+    End Function
+
     Public Sub Units()
 
-        If ComboBox1.Text = "m" Then H = TextBox1.Text
+        If ComboBox1.Text = "m" Then H = ToNumber(TextBox1.Text)
         ' For example, 1000 ft becomes 304.8 m.
-        If ComboBox1.Text = "ft" Then H = TextBox1.Text / 3.2808399
+        If ComboBox1.Text = "ft" Then H = ToNumber(TextBox1.Text) / 3.2808399
 
-        If ComboBox3.Text = "m/s" Then V = TextBox3.Text
-        If ComboBox3.Text = "km/h" Then V = TextBox3.Text / 3.6
-        If ComboBox3.Text = "kts" Then V = TextBox3.Text / 1.9438447
-        If ComboBox3.Text = "mph" Then V = TextBox3.Text / 2.2369363
+        If ComboBox3.Text = "m/s" Then V = ToNumber(TextBox3.Text)
+        If ComboBox3.Text = "km/h" Then V = ToNumber(TextBox3.Text) / 3.6
+        If ComboBox3.Text = "kts" Then V = ToNumber(TextBox3.Text) / 1.9438447
+        If ComboBox3.Text = "mph" Then V = ToNumber(TextBox3.Text) / 2.2369363
 
-        If ComboBox4.Text = "m" Then l = TextBox4.Text
-        If ComboBox4.Text = "ft" Then l = TextBox4.Text / 3.2808399
+        If ComboBox4.Text = "m" Then l = ToNumber(TextBox4.Text)
+        If ComboBox4.Text = "ft" Then l = ToNumber(TextBox4.Text) / 3.2808399
 
     End Sub
 

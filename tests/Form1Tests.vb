@@ -120,8 +120,6 @@ Public Class Form1Tests
             f.TextBox1.Text = "1000"
             f.TextBox1.Text = ""
             Assert.Equal("0", f.TextBox1.Text)
-            f.TextBox1.Text = "-"
-            Assert.Equal("0", f.TextBox1.Text)
             f.TextBox2.Text = "15"
             f.TextBox2.Text = ""
             f.TextBox3.Text = "100"
@@ -130,6 +128,12 @@ Public Class Form1Tests
             Assert.Equal({"0", "0", "0", "1"}, {f.TextBox1.Text, f.TextBox2.Text, f.TextBox3.Text, f.TextBox4.Text})
             Assert.Equal({"288.15", "340.3", "0", "101325", "0"},
                          {f.TextBox5.Text, f.TextBox6.Text, f.TextBox7.Text, f.TextBox8.Text, f.TextBox12.Text})
+            ' Half-typed text counts as 0 and stays for the user to go on typing.
+            f.TextBox1.Text = "-"
+            f.TextBox2.Text = "-"
+            f.TextBox3.Text = "."
+            f.TextBox4.Text = "a"
+            Assert.Equal({"-", "288.15", "0", "101325"}, {f.TextBox1.Text, f.TextBox5.Text, f.TextBox7.Text, f.TextBox8.Text})
         End Using
     End Sub
 
