@@ -37,7 +37,7 @@ Public Class Form1
     ''' <summary>
     ''' Needs H and l in metres, V in m/s and deltaT already set. Run sets them by calling Units
     ''' first. Outside -2000..86000 m no branch below matches, so Ha, gamma, Ta and pa keep their
-    ''' previous values.
+    ''' previous values, and T keeps its previous value with the offset it had.
     ''' </summary>
     Public Sub ISA_Calculation()
 
@@ -124,7 +124,8 @@ Public Class Form1
         Else If H > 20000 And H <= 32000 Then T = Ta + gamma * (H - Ha) _
         Else If H > 11000 And H <= 20000 Then T = Ta _
         Else If H >= 0 And H <= 11000 Then T = Ta + gamma * (H - Ha) _
-        Else If H >= -2000 And H < 0 Then T = Ta + gamma * (H - Ha)
+        Else If H >= -2000 And H < 0 Then T = Ta + gamma * (H - Ha) _
+        Else T = T - ToNumber(deltaT)
 
         ' The offset is added after the layer temperature. Pressure below uses Ta and gamma only,
         ' so deltaT changes T, a, rho and the viscosities but not p.
