@@ -200,7 +200,7 @@ Public Class Form1
         If ComboBox5.Text = "°C" Then TextBox5.Text = Math.Round(T - 273.15, 2)
 
         If ComboBox6.Text = "m/s" Then TextBox6.Text = Math.Round(a, 2)
-        If ComboBox6.Text = "km/h" Then TextBox6.Text = Math.Round(a * 3.6, 2)
+        If ComboBox6.Text = "km/h" Then TextBox6.Text = Math.Round(a * fv1, 2)
         If ComboBox6.Text = "kts" Then TextBox6.Text = Math.Round(a * 1.9438447, 2)
         If ComboBox6.Text = "mph" Then TextBox6.Text = Math.Round(a * 2.2369363, 2)
 
@@ -296,15 +296,15 @@ Public Class Form1
 
         If ComboBox1.Text = "m" Then H = ToNumber(TextBox1.Text)
         ' For example, 1000 ft becomes 304.8 m.
-        If ComboBox1.Text = "ft" Then H = ToNumber(TextBox1.Text) / 3.2808399
+        If ComboBox1.Text = "ft" Then H = ToNumber(TextBox1.Text) / fh
 
         If ComboBox3.Text = "m/s" Then V = ToNumber(TextBox3.Text)
-        If ComboBox3.Text = "km/h" Then V = ToNumber(TextBox3.Text) / 3.6
+        If ComboBox3.Text = "km/h" Then V = ToNumber(TextBox3.Text) / fv1
         If ComboBox3.Text = "kts" Then V = ToNumber(TextBox3.Text) / 1.9438447
         If ComboBox3.Text = "mph" Then V = ToNumber(TextBox3.Text) / 2.2369363
 
         If ComboBox4.Text = "m" Then l = ToNumber(TextBox4.Text)
-        If ComboBox4.Text = "ft" Then l = ToNumber(TextBox4.Text) / 3.2808399
+        If ComboBox4.Text = "ft" Then l = ToNumber(TextBox4.Text) / fh
 
     End Sub
 
@@ -315,19 +315,19 @@ Public Class Form1
     ''' </summary>
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
         If ComboBox1.Text = "m" Then TextBox1.Text = H
-        If ComboBox1.Text = "ft" Then TextBox1.Text = H * 3.2808399
+        If ComboBox1.Text = "ft" Then TextBox1.Text = H * fh
     End Sub
 
     Private Sub ComboBox3_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
         If ComboBox3.Text = "m/s" Then TextBox3.Text = V
-        If ComboBox3.Text = "km/h" Then TextBox3.Text = V * 3.6
+        If ComboBox3.Text = "km/h" Then TextBox3.Text = V * fv1
         If ComboBox3.Text = "kts" Then TextBox3.Text = V * 1.9438447
         If ComboBox3.Text = "mph" Then TextBox3.Text = V * 2.2369363
     End Sub
 
     Private Sub ComboBox4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox4.SelectedIndexChanged
         If ComboBox4.Text = "m" Then TextBox4.Text = l
-        If ComboBox4.Text = "ft" Then TextBox4.Text = l * 3.2808399
+        If ComboBox4.Text = "ft" Then TextBox4.Text = l * fh
     End Sub
 
     Private Sub ComboBox5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox5.SelectedIndexChanged
@@ -337,7 +337,7 @@ Public Class Form1
 
     Private Sub ComboBox6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox6.SelectedIndexChanged
         If ComboBox6.Text = "m/s" Then TextBox6.Text = Math.Round(a, 2)
-        If ComboBox6.Text = "km/h" Then TextBox6.Text = Math.Round(a * 3.6, 2)
+        If ComboBox6.Text = "km/h" Then TextBox6.Text = Math.Round(a * fv1, 2)
         If ComboBox6.Text = "kts" Then TextBox6.Text = Math.Round(a * 1.9438447, 2)
         If ComboBox6.Text = "mph" Then TextBox6.Text = Math.Round(a * 2.2369363, 2)
     End Sub
