@@ -318,7 +318,7 @@ Public Class Form1
         If ComboBox1.Text = "ft" Then TextBox1.Text = H * fh
     End Sub
 
-    Private Sub ComboBox3_SelectedIndexChanged_1(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
+    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
         If ComboBox3.Text = "m/s" Then TextBox3.Text = V
         If ComboBox3.Text = "km/h" Then TextBox3.Text = V * fv1
         If ComboBox3.Text = "kts" Then TextBox3.Text = V * 1.9438447
