@@ -19,7 +19,7 @@ Public Class Form1Tests
     End Function
 
     <Fact>
-    Public Sub Job1_OpensWithSeaLevelValues()
+    Public Sub OpensWithSeaLevelValues()
         Using f = Opened()
             Assert.Equal({"0", "0", "0", "1"}, {f.TextBox1.Text, f.TextBox2.Text, f.TextBox3.Text, f.TextBox4.Text})
             Assert.Equal({"m", "m/s", "m", "K", "m/s", "Pa", "kg/m³", "N.sec/m²", "m²/s"},
@@ -31,7 +31,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Job2_AltitudeInMetres()
+    Public Sub AltitudeInMetres()
         Using f = Opened()
             f.TextBox1.Text = "11000"
             Assert.Equal({"216.65", "295.07", "22632.68", "0.363921"},
@@ -40,7 +40,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Job3_AltitudeInFeet()
+    Public Sub AltitudeInFeet()
         Using f = Opened(), metres = Opened()
             f.ComboBox1.SelectedItem = "ft"
             f.TextBox1.Text = "1000"
@@ -51,7 +51,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Job4_TemperatureOffset()
+    Public Sub TemperatureOffset()
         Using f = Opened()
             f.TextBox2.Text = "15"
             Assert.Equal({"303.15", "349.04", "101325"}, {f.TextBox5.Text, f.TextBox6.Text, f.TextBox8.Text})
@@ -63,7 +63,7 @@ Public Class Form1Tests
     <InlineData("km/h", "360")>
     <InlineData("kts", "194.38447")>
     <InlineData("mph", "223.69363")>
-    Public Sub Job5_MachNumberFromVelocity(unit As String, typed As String)
+    Public Sub MachNumberFromVelocity(unit As String, typed As String)
         Using f = Opened()
             f.ComboBox3.SelectedItem = unit
             f.TextBox3.Text = typed
@@ -72,7 +72,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Job6_ReynoldsNumberAndSkinFriction()
+    Public Sub ReynoldsNumberAndSkinFriction()
         Using f = Opened()
             f.TextBox3.Text = "100"
             Assert.Equal({"6,760,160", "0.000511", "0.003175"}, {f.TextBox12.Text, f.TextBox15.Text, f.TextBox16.Text})
@@ -84,7 +84,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Job7_InputUnitChangeKeepsThePhysicalValue()
+    Public Sub InputUnitChangeKeepsThePhysicalValue()
         Using f = Opened()
             f.TextBox1.Text = "1000"
             f.TextBox3.Text = "100"
@@ -98,7 +98,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Job8_ResultInAnotherUnit()
+    Public Sub ResultInAnotherUnit()
         Using f = Opened()
             f.ComboBox5.SelectedItem = "°C"
             f.ComboBox6.SelectedItem = "kts"
@@ -115,7 +115,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Job9_EmptyOrHalfTypedInput()
+    Public Sub EmptyOrHalfTypedInput()
         Using f = Opened()
             f.TextBox1.Text = "1000"
             f.TextBox1.Text = ""
